@@ -77,7 +77,7 @@ Partial Class FrmPickAPort
         'LblBaudRate
         '
         Me.LblBaudRate.AutoSize = True
-        Me.LblBaudRate.Location = New System.Drawing.Point(202, 34)
+        Me.LblBaudRate.Location = New System.Drawing.Point(21, 34)
         Me.LblBaudRate.Name = "LblBaudRate"
         Me.LblBaudRate.Size = New System.Drawing.Size(58, 13)
         Me.LblBaudRate.TabIndex = 5
@@ -86,7 +86,7 @@ Partial Class FrmPickAPort
         'LblCommPort
         '
         Me.LblCommPort.AutoSize = True
-        Me.LblCommPort.Location = New System.Drawing.Point(21, 34)
+        Me.LblCommPort.Location = New System.Drawing.Point(202, 34)
         Me.LblCommPort.Name = "LblCommPort"
         Me.LblCommPort.Size = New System.Drawing.Size(58, 13)
         Me.LblCommPort.TabIndex = 6
