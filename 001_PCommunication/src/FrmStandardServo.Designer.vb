@@ -35,52 +35,52 @@ Partial Class FrmStandardServo
         '
         Me.BtnLeft.Location = New System.Drawing.Point(12, 51)
         Me.BtnLeft.Name = "BtnLeft"
-        Me.BtnLeft.Size = New System.Drawing.Size(75, 23)
+        Me.BtnLeft.Size = New System.Drawing.Size(85, 23)
         Me.BtnLeft.TabIndex = 0
         Me.BtnLeft.Text = "LEFT"
         Me.BtnLeft.UseVisualStyleBackColor = True
         '
         'BtnLeftCenter
         '
-        Me.BtnLeftCenter.Location = New System.Drawing.Point(93, 51)
+        Me.BtnLeftCenter.Location = New System.Drawing.Point(103, 51)
         Me.BtnLeftCenter.Name = "BtnLeftCenter"
-        Me.BtnLeftCenter.Size = New System.Drawing.Size(75, 23)
+        Me.BtnLeftCenter.Size = New System.Drawing.Size(85, 23)
         Me.BtnLeftCenter.TabIndex = 1
         Me.BtnLeftCenter.Text = "LEFT CENTER"
         Me.BtnLeftCenter.UseVisualStyleBackColor = True
         '
         'BtnCenter
         '
-        Me.BtnCenter.Location = New System.Drawing.Point(174, 51)
+        Me.BtnCenter.Location = New System.Drawing.Point(194, 51)
         Me.BtnCenter.Name = "BtnCenter"
-        Me.BtnCenter.Size = New System.Drawing.Size(75, 23)
+        Me.BtnCenter.Size = New System.Drawing.Size(85, 23)
         Me.BtnCenter.TabIndex = 2
         Me.BtnCenter.Text = "CENTER"
         Me.BtnCenter.UseVisualStyleBackColor = True
         '
         'BtnRightCenter
         '
-        Me.BtnRightCenter.Location = New System.Drawing.Point(255, 51)
+        Me.BtnRightCenter.Location = New System.Drawing.Point(285, 51)
         Me.BtnRightCenter.Name = "BtnRightCenter"
-        Me.BtnRightCenter.Size = New System.Drawing.Size(75, 23)
+        Me.BtnRightCenter.Size = New System.Drawing.Size(85, 23)
         Me.BtnRightCenter.TabIndex = 3
         Me.BtnRightCenter.Text = "RIGHT CENTER"
         Me.BtnRightCenter.UseVisualStyleBackColor = True
         '
         'BtnRight
         '
-        Me.BtnRight.Location = New System.Drawing.Point(336, 51)
+        Me.BtnRight.Location = New System.Drawing.Point(376, 51)
         Me.BtnRight.Name = "BtnRight"
-        Me.BtnRight.Size = New System.Drawing.Size(75, 23)
+        Me.BtnRight.Size = New System.Drawing.Size(85, 23)
         Me.BtnRight.TabIndex = 4
         Me.BtnRight.Text = "RIGHT"
         Me.BtnRight.UseVisualStyleBackColor = True
         '
         'BtnExit
         '
-        Me.BtnExit.Location = New System.Drawing.Point(336, 131)
+        Me.BtnExit.Location = New System.Drawing.Point(376, 131)
         Me.BtnExit.Name = "BtnExit"
-        Me.BtnExit.Size = New System.Drawing.Size(75, 23)
+        Me.BtnExit.Size = New System.Drawing.Size(85, 23)
         Me.BtnExit.TabIndex = 5
         Me.BtnExit.Text = "Exit"
         Me.BtnExit.UseVisualStyleBackColor = True
@@ -88,7 +88,7 @@ Partial Class FrmStandardServo
         'LblSendingThis
         '
         Me.LblSendingThis.AutoSize = True
-        Me.LblSendingThis.Location = New System.Drawing.Point(174, 100)
+        Me.LblSendingThis.Location = New System.Drawing.Point(206, 100)
         Me.LblSendingThis.Name = "LblSendingThis"
         Me.LblSendingThis.Size = New System.Drawing.Size(48, 13)
         Me.LblSendingThis.TabIndex = 6
@@ -98,7 +98,7 @@ Partial Class FrmStandardServo
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(423, 166)
+        Me.ClientSize = New System.Drawing.Size(473, 166)
         Me.Controls.Add(Me.LblSendingThis)
         Me.Controls.Add(Me.BtnExit)
         Me.Controls.Add(Me.BtnRight)

@@ -3,8 +3,7 @@ Public Class PickAPortTests
 
     <Fact>
     Public Sub ListsRatesAndPortsThenOpensReshowsAndClosesThePort()
-        Main.SelectCommPortToolStripMenuItem.PerformClick()
-        Dim pick As FrmPickAPort = Shown(Of FrmPickAPort)()
+        Dim pick As FrmPickAPort = PickAPort()
         Assert.Equal({2400, 4800, 9600, 19200, 38400, 57600, 115200}, pick.CmbBaudRate.Items.Cast(Of Integer)())
         Assert.Equal(My.Computer.Ports.SerialPortNames, pick.CmbCommPort.Items.Cast(Of String)())
         Assert.Contains(PortName, pick.CmbCommPort.Items.Cast(Of String)())
@@ -23,8 +22,7 @@ Public Class PickAPortTests
 
         pick.BtnExit.PerformClick()
         Assert.Empty(Application.OpenForms.OfType(Of FrmPickAPort)())
-        Main.SelectCommPortToolStripMenuItem.PerformClick()
-        pick = Shown(Of FrmPickAPort)()
+        pick = PickAPort()
         Assert.Equal(PortName, pick.CmbCommPort.Text)
         Assert.Equal("9600", pick.CmbBaudRate.Text)
         Assert.False(pick.BtnOpenPort.Enabled)
@@ -37,8 +35,7 @@ Public Class PickAPortTests
 
     <Fact>
     Public Sub OpenPortWithNothingPickedAsksForAPortAndRate()
-        Main.SelectCommPortToolStripMenuItem.PerformClick()
-        Dim pick As FrmPickAPort = Shown(Of FrmPickAPort)()
+        Dim pick As FrmPickAPort = PickAPort()
         pick.CmbCommPort.SelectedIndex = -1
         Assert.Equal("PCommunication: Select a Port and BaudRate", MessageOf(AddressOf pick.BtnOpenPort.PerformClick))
         Assert.False(Module1._port.IsOpen)
@@ -47,8 +44,7 @@ Public Class PickAPortTests
 
     <Fact>
     Public Sub APortThatWillNotOpenIsReportedAndCanBeTriedAgain()
-        Main.SelectCommPortToolStripMenuItem.PerformClick()
-        Dim pick As FrmPickAPort = Shown(Of FrmPickAPort)()
+        Dim pick As FrmPickAPort = PickAPort()
         pick.CmbCommPort.Items.Add("/dev/ttyUSB-none")
         pick.CmbCommPort.SelectedItem = "/dev/ttyUSB-none"
         Assert.Equal("PCommunication: Error trying to open the port", MessageOf(AddressOf pick.BtnOpenPort.PerformClick))

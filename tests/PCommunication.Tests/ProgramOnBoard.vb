@@ -18,14 +18,18 @@ Public MustInherit Class ProgramOnBoard
         Board.Open()
     End Sub
 
-    ''' <summary>Options > Select Comm Port, the stand-in's port picked, then Open Port.</summary>
-    Protected Function OpenPort() As FrmPickAPort
+    ''' <summary>Options > Select Comm Port.</summary>
+    Protected Function PickAPort() As FrmPickAPort
         Main.SelectCommPortToolStripMenuItem.PerformClick()
-        Dim pick As FrmPickAPort = Shown(Of FrmPickAPort)()
+        Return Shown(Of FrmPickAPort)()
+    End Function
+
+    ''' <summary>Options > Select Comm Port, the stand-in's port picked, then Open Port.</summary>
+    Protected Sub OpenPort()
+        Dim pick As FrmPickAPort = PickAPort()
         pick.CmbCommPort.SelectedItem = PortName
         pick.BtnOpenPort.PerformClick()
-        Return pick
-    End Function
+    End Sub
 
     Protected Shared Function Shown(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().Single()
