@@ -56,10 +56,14 @@ Public MustInherit Class ProgramOnBoard
         Return message
     End Function
 
-    ''' <summary>What reached the board within a short wait, without waiting for a line.</summary>
+    ''' <summary>What reached the board within a second, or nothing.</summary>
     Protected Function BoardGot() As String
-        Threading.Thread.Sleep(300)
-        If Board.BytesToRead = 0 Then Return ""
+        Dim waited As Stopwatch = Stopwatch.StartNew()
+        Do While Board.BytesToRead = 0
+            If waited.ElapsedMilliseconds > 1000 Then Return ""
+            Threading.Thread.Sleep(20)
+        Loop
+        Threading.Thread.Sleep(100)
         Return Board.ReadExisting()
     End Function
 
