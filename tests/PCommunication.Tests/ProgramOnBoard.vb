@@ -70,9 +70,14 @@ Public MustInherit Class ProgramOnBoard
     ''' <summary>Writes from the board and waits until the program's port has it.</summary>
     Protected Sub BoardSends(ByVal text As String)
         Board.Write(text)
+        PumpWhile(Function() Module1._port.BytesToRead < text.Length)
+    End Sub
+
+    ''' <summary>Lets the forms run, and the timer tick, for three seconds at most, while the condition holds.</summary>
+    Protected Shared Sub PumpWhile(ByVal condition As Func(Of Boolean))
         Dim waited As Stopwatch = Stopwatch.StartNew()
-        Do While Module1._port.BytesToRead < text.Length AndAlso waited.ElapsedMilliseconds < 3000
-            Threading.Thread.Sleep(20)
+        Do While condition() AndAlso waited.ElapsedMilliseconds < 3000
+            Application.DoEvents()
         Loop
     End Sub
 

@@ -42,12 +42,4 @@ Public Class RecievingTests
         PumpWhile(Function() Main.TxtRecieved.Text = "")
         Assert.Equal("250", Main.TxtRecieved.Text)
     End Sub
-
-    ''' <summary>Lets the timer tick, for three seconds at most, while the condition holds.</summary>
-    Private Shared Sub PumpWhile(ByVal condition As Func(Of Boolean))
-        Dim waited As Stopwatch = Stopwatch.StartNew()
-        Do While condition() AndAlso waited.ElapsedMilliseconds < 3000
-            Application.DoEvents()
-        Loop
-    End Sub
 End Class
