@@ -58,11 +58,8 @@ Public MustInherit Class ProgramOnBoard
 
     ''' <summary>What reached the board within a second, or nothing.</summary>
     Protected Function BoardGot() As String
-        Dim waited As Stopwatch = Stopwatch.StartNew()
-        Do While Board.BytesToRead = 0
-            If waited.ElapsedMilliseconds > 1000 Then Return ""
-            Threading.Thread.Sleep(20)
-        Loop
+        PumpWhile(Function() Board.BytesToRead = 0, 1000)
+        If Board.BytesToRead = 0 Then Return ""
         Threading.Thread.Sleep(100)
         Return Board.ReadExisting()
     End Function
@@ -73,10 +70,10 @@ Public MustInherit Class ProgramOnBoard
         PumpWhile(Function() Module1._port.BytesToRead < text.Length)
     End Sub
 
-    ''' <summary>Lets the forms run, and the timer tick, for three seconds at most, while the condition holds.</summary>
-    Protected Shared Sub PumpWhile(ByVal condition As Func(Of Boolean))
+    ''' <summary>Lets the forms run, and the timer tick, while the condition holds, for three seconds unless told otherwise.</summary>
+    Protected Shared Sub PumpWhile(ByVal condition As Func(Of Boolean), Optional ByVal milliseconds As Integer = 3000)
         Dim waited As Stopwatch = Stopwatch.StartNew()
-        Do While condition() AndAlso waited.ElapsedMilliseconds < 3000
+        Do While condition() AndAlso waited.ElapsedMilliseconds < milliseconds
             Application.DoEvents()
         Loop
     End Sub
