@@ -16,6 +16,7 @@ Public MustInherit Class ProgramOnBoard
     Protected Sub New()
         Main.Show()
         Board.Open()
+        Board.DiscardInBuffer() ' what an earlier, failed test left unread
     End Sub
 
     ''' <summary>Options > Select Comm Port.</summary>
