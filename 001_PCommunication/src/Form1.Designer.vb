@@ -125,7 +125,7 @@ Partial Class Form1
         'LstbxCommandList
         '
         Me.LstbxCommandList.FormattingEnabled = True
-        Me.LstbxCommandList.Items.AddRange(New Object() {"PIN0", "PIN1", "PIN2", "PIN3", "PIN4", "PIN5", "PIN6", "PIN7", "PIN8", "PIN9", "PIN10", "PIN11", "PIN12", "PIN13", "PIN14", "PIN15", "LEFT", "LEFT CENTER", "CENTER", "RIGHT CENTER", "RIGHT", "SPIN RIGHT", "SLOW RIGHT", "SPIN STOP", "SLOW LEFT", "LEFT"})
+        Me.LstbxCommandList.Items.AddRange(New Object() {"PIN0", "PIN1", "PIN2", "PIN3", "PIN4", "PIN5", "PIN6", "PIN7", "PIN8", "PIN9", "PIN10", "PIN11", "PIN12", "PIN13", "PIN14", "PIN15", "LEFT", "LEFT CENTER", "CENTER", "RIGHT CENTER", "RIGHT", "SPIN RIGHT", "SLOW RIGHT", "SPIN STOP", "SLOW LEFT", "SPIN LEFT"})
         Me.LstbxCommandList.Location = New System.Drawing.Point(6, 160)
         Me.LstbxCommandList.Name = "LstbxCommandList"
         Me.LstbxCommandList.Size = New System.Drawing.Size(95, 56)

@@ -21,6 +21,9 @@ Public Class SendingTests
         Assert.Equal("", Main.TxtSend.Text)
         Assert.Equal("", Main.LblWhatToSend.Text)
         Assert.Equal("", BoardGot())
+
+        Main.LstbxCommandList.SelectedIndex = Main.LstbxCommandList.Items.Count - 1
+        Assert.Equal("SPIN LEFT" & vbCr & vbLf, BoardGot())
     End Sub
 
     <Fact>
