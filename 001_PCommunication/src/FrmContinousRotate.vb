@@ -1,4 +1,3 @@
-Imports System.Type
 Public Class FrmContinousRotate
 
     ''' <summary>
@@ -11,8 +10,8 @@ Public Class FrmContinousRotate
             TxtContinousRotate.Text = "SPIN LEFT"
         End If
         LblSendingThis.Text = TxtContinousRotate.Text
-        ' Same test as IsOpen; the label still shows the command when nothing is sent.
-        If Not (_port.IsOpen = False) Then
+        ' The label still shows the command when nothing is sent.
+        If _port.IsOpen Then
             SendTheText(LblSendingThis.Text)
         End If
     End Sub
@@ -32,7 +31,7 @@ Public Class FrmContinousRotate
             TxtContinousRotate.Text = "SPIN RIGHT"
         End If
         LblSendingThis.Text = TxtContinousRotate.Text
-        If Not (_port.IsOpen = False) Then
+        If _port.IsOpen Then
             SendTheText(LblSendingThis.Text)
         End If
     End Sub
