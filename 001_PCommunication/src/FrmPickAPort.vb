@@ -5,7 +5,7 @@ Public Class FrmPickAPort
     ''' </summary>
     ''' <param name="sender">object sender</param>
     ''' <param name="e">Event arguments</param>
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmPickAPort_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Load standard Baud Rates
         CmbBaudRate.Items.Add(2400)
