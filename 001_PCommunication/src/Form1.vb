@@ -30,9 +30,8 @@ Public Class Form1
     Private Sub BtnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSend.Click 'sends the text
         ' A CR is added here, and WriteLine then appends the port's NewLine after it, so the board
         ' gets the text, a CR, then the NewLine.
-        Dim ENTER As String = TxtSend.Text + Chr(13)
         If Module1._port.IsOpen Then
-            _port.WriteLine(ENTER) 'write the line 'text' to the openport
+            _port.WriteLine(TxtSend.Text & vbCr) 'write the line 'text' to the openport
         Else
             MsgBox("NO COMMUNICATION PORT IS DETECTED" & vbCrLf & vbLf & "PLEASE TRY AGAIN" & vbCrLf & "SEE THE OPTIONS MENU", MsgBoxStyle.OkOnly, "No Communication Port has been detected")
         End If
