@@ -5,9 +5,7 @@ Public Class FrmStandardServo
     ''' </summary>
     Private Sub BtnPosition_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLeft.Click, BtnLeftCenter.Click, BtnCenter.Click, BtnRightCenter.Click, BtnRight.Click
         LblSendingThis.Text = CType(sender, System.Windows.Forms.Button).Text
-        If _port.IsOpen Then
-            SendTheText(LblSendingThis.Text)
-        End If
+        SendTheText(LblSendingThis.Text)
     End Sub
 
     Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
